@@ -129,7 +129,6 @@ Public Class Form1Tests
         Pick(1, "白羊座")
         Pick(2, "白羊座")
         CType(Find("Button13"), Button).PerformClick()
-        SelectTab("TabPage4")
         Assert.Equal("", Shown("t") & Shown("x"))
         For row = 1 To 12
             Assert.Equal("選擇", Find("ComboBox" & row).Text)

@@ -138,10 +138,23 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Resets the game tab. It hides all 24 markers, then puts the placeholder back in each box.
+    ''' Resets the game tab. It clears each box's choice, so that picking the same name again is
+    ''' a change, hides all 24 markers, then puts the placeholder back in each box.
     ''' The placeholder is in no Items list and is no row's answer.
     ''' </summary>
     Private Sub Button13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        ComboBox1.SelectedIndex = -1
+        ComboBox2.SelectedIndex = -1
+        ComboBox3.SelectedIndex = -1
+        ComboBox4.SelectedIndex = -1
+        ComboBox5.SelectedIndex = -1
+        ComboBox6.SelectedIndex = -1
+        ComboBox7.SelectedIndex = -1
+        ComboBox8.SelectedIndex = -1
+        ComboBox9.SelectedIndex = -1
+        ComboBox10.SelectedIndex = -1
+        ComboBox11.SelectedIndex = -1
+        ComboBox12.SelectedIndex = -1
         t1.Visible = False
         t2.Visible = False
         t3.Visible = False

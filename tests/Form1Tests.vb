@@ -133,5 +133,6 @@ Public Class Form1Tests
         For row = 1 To 12
             Assert.Equal("選擇", Find("ComboBox" & row).Text)
         Next
+        Assert.Equal("t", Pick(1, "白羊座"))
     End Sub
 End Class

@@ -142,7 +142,7 @@ Public Class Form1
     ''' a change, hides all 24 markers, then puts the placeholder back in each box.
     ''' The placeholder is in no Items list and is no row's answer.
     ''' </summary>
-    Private Sub Button13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ComboBox1.SelectedIndex = -1
         ComboBox2.SelectedIndex = -1
         ComboBox3.SelectedIndex = -1
@@ -195,11 +195,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Wired to search.Click through Handles, not to Button13, despite its name. TextBox1.Text is
-    ''' compared exactly, with no trimming. Extra spaces or a line break typed into the multiline
-    ''' box therefore fall through to the error branch.
+    ''' TextBox1.Text is compared exactly, with no trimming. Extra spaces or a line break typed into
+    ''' the multiline box therefore fall through to the error branch.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles search.Click
+    Private Sub search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles search.Click
         ' Some signs are accepted under two names. 牡羊座 and 白羊座 both show i1 with the same story,
         ' 人馬座 and 射手座 both show i9, and 山羊座 and 摩羯座 both show i10. Of each pair, only 白羊座, 射手座 and
         ' 摩羯座 appear in the game tab's lists.

@@ -202,7 +202,7 @@ Public Class Form1
         ' Some signs are accepted under two names. 牡羊座 and 白羊座 both show i1 with the same story,
         ' 人馬座 and 射手座 both show i9, and 山羊座 and 摩羯座 both show i10. Of each pair, only 白羊座, 射手座 and
         ' 摩羯座 appear in the game tab's lists.
-        Dim aries As String = "牡羊座"
+        Dim Aries As String = "牡羊座"
         Dim Taurus As String = "金牛座"
         Dim Gemini As String = "雙子座"
         Dim Cancer As String = "巨蟹座"
@@ -213,18 +213,15 @@ Public Class Form1
         Dim Sagittarius As String = "人馬座"
         Dim Archer As String = "射手座"
         Dim Capricornus As String = "山羊座"
-        ' The variable names do not follow their values; only the string decides the branch.
-        ' Aquarius holds the second name for i10, Pisces holds the name that shows i11, and
-        ' Piscess the name that shows i12.
-        Dim Aquarius As String = "摩羯座"
-        Dim Pisces As String = "水瓶座"
-        Dim Piscess As String = "雙魚座"
-        Dim Arie As String = "白羊座"
+        Dim Capricorn As String = "摩羯座"
+        Dim Aquarius As String = "水瓶座"
+        Dim Pisces As String = "雙魚座"
+        Dim Ram As String = "白羊座"
 
         ' Every branch shows exactly one icon and hides the other eleven. All icons are 70 by 70
         ' at about the same spot (x 368 or 370, y 84), so any icon left visible would overlap the
         ' new one. For example, searching 射手座 and then 金牛座 must leave only i2 showing.
-        If TextBox1.Text = aries Then
+        If TextBox1.Text = Aries Then
             i1.Visible = True
             i2.Visible = False
             i3.Visible = False
@@ -391,7 +388,7 @@ Public Class Form1
 
             Label1.Text = "野山之神潘恩以牧神身份成為牧羊人的守護神，其外表是上半身為人，下半身為山羊，因此不是很出色。但卻是充滿朝氣活力，最愛唱歌和跳舞。有一天他在河畔巧遇仙子裘林克絲，一見鍾情下欲跟蹤時，裘林克絲乃驚慌而逃。潘恩窮追不捨，被追的裘林克絲乃向神禱告，突然消失蹤影，只見一隻蘆葦在風中搖曳。失望的潘恩就摘下蘆葦製成笛子，吹奏思念之歌。有天在河邊設宴的眾神正聆聽潘嗯吹奏時，突然怪物傑凡出現，眾神馬上化身為各種動物逃王。慌忙的潘恩也化成魚跳至水中，但只有下半身是魚形，又是奇怪的模樣"
 
-        ElseIf TextBox1.Text = Aquarius Then
+        ElseIf TextBox1.Text = Capricorn Then
             i10.Visible = True
             i2.Visible = False
             i3.Visible = False
@@ -407,7 +404,7 @@ Public Class Form1
 
             Label1.Text = "野山之神潘恩以牧神身份成為牧羊人的守護神，其外表是上半身為人，下半身為山羊，因此不是很出色。但卻是充滿朝氣活力，最愛唱歌和跳舞。有一天他在河畔巧遇仙子裘林克絲，一見鍾情下欲跟蹤時，裘林克絲乃驚慌而逃。潘恩窮追不捨，被追的裘林克絲乃向神禱告，突然消失蹤影，只見一隻蘆葦在風中搖曳。失望的潘恩就摘下蘆葦製成笛子，吹奏思念之歌。有天在河邊設宴的眾神正聆聽潘嗯吹奏時，突然怪物傑凡出現，眾神馬上化身為各種動物逃王。慌忙的潘恩也化成魚跳至水中，但只有下半身是魚形，又是奇怪的模樣"
 
-        ElseIf TextBox1.Text = Pisces Then
+        ElseIf TextBox1.Text = Aquarius Then
             i11.Visible = True
             i2.Visible = False
             i3.Visible = False
@@ -422,7 +419,7 @@ Public Class Form1
             i12.Visible = False
             Label1.Text = "眾神在所住的奧林匹斯神殿社酒宴，暢飲涅塔爾神酒。此時負責斟酒的是宙斯和赫拉王妃的女兒赫貝。赫貝之美遠近馳名，但到了適婚年齡，就因和宙斯之子格拉斯結婚之故，不能再擔任斟酒職務。宙斯乃尋找接班人，有一天宙斯下凡時，發現一名追羊的美少年，乃化身為鷺將他抓住，少年就更名為卡尼梅德斯，成為御用牧羊人。宙斯賜他永保年輕，可是卻必須要終身擔任斟酒職務。卡尼梅德斯覺得相當光榮，總是勤奮的工作。深受感動的宙斯"
 
-        ElseIf TextBox1.Text = Piscess Then
+        ElseIf TextBox1.Text = Pisces Then
             i12.Visible = True
             i2.Visible = False
             i3.Visible = False
@@ -437,7 +434,7 @@ Public Class Form1
             i1.Visible = False
             Label1.Text = "有一天眾神因為天氣佳之故，乃在河畔設宴。愛好音樂的眾神們快樂的唱歌和彈奏樂器，氣氛相當熱絡。突然傳來悽厲的叫聲，這就是肩膀下長出一百尾蛇，擁有大羽翼怪物的傑凡。眾神一看不妙，乃四處逃走，宙斯化為鳥，阿波羅化為烏鴉，赫拉化為牡牛，裘林梭斯化為山羊，眾神皆以動物之姿逃離。愛和美之女神阿弗羅裘特與其子戀愛之神耶羅斯乃化身為魚，遁入尤法拉特斯河中。那時彼此決定用緞帶將兩人尾巴綁在一起，永不分開，就這樣順利從怪物手中逃脫。母子倆就這樣以尾巴相連，永不分離的姿勢升天，這就是雙魚座的由來"
 
-        ElseIf TextBox1.Text = Arie Then
+        ElseIf TextBox1.Text = Ram Then
             i1.Visible = True
             i2.Visible = False
             i3.Visible = False

@@ -88,7 +88,7 @@ Partial Class Form1
         Me.p10 = New System.Windows.Forms.PictureBox
         Me.p12 = New System.Windows.Forms.PictureBox
         Me.p11 = New System.Windows.Forms.PictureBox
-        Me.Pp9 = New System.Windows.Forms.PictureBox
+        Me.p9 = New System.Windows.Forms.PictureBox
         Me.p8 = New System.Windows.Forms.PictureBox
         Me.p3 = New System.Windows.Forms.PictureBox
         Me.p2 = New System.Windows.Forms.PictureBox
@@ -139,7 +139,7 @@ Partial Class Form1
         CType(Me.p10, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.p12, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.p11, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Pp9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.p9, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.p8, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.p3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.p2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -421,7 +421,7 @@ Partial Class Form1
         Me.TabPage4.Controls.Add(Me.p10)
         Me.TabPage4.Controls.Add(Me.p12)
         Me.TabPage4.Controls.Add(Me.p11)
-        Me.TabPage4.Controls.Add(Me.Pp9)
+        Me.TabPage4.Controls.Add(Me.p9)
         Me.TabPage4.Controls.Add(Me.p8)
         Me.TabPage4.Controls.Add(Me.p3)
         Me.TabPage4.Controls.Add(Me.p2)
@@ -889,14 +889,14 @@ Partial Class Form1
         Me.p11.TabIndex = 15
         Me.p11.TabStop = False
         '
-        'Pp9
+        'p9
         '
-        Me.Pp9.Image = My.Resources.Resources._2
-        Me.Pp9.Location = New System.Drawing.Point(337, 261)
-        Me.Pp9.Name = "Pp9"
-        Me.Pp9.Size = New System.Drawing.Size(76, 78)
-        Me.Pp9.TabIndex = 14
-        Me.Pp9.TabStop = False
+        Me.p9.Image = My.Resources.Resources._2
+        Me.p9.Location = New System.Drawing.Point(337, 261)
+        Me.p9.Name = "p9"
+        Me.p9.Size = New System.Drawing.Size(76, 78)
+        Me.p9.TabIndex = 14
+        Me.p9.TabStop = False
         '
         'p8
         '
@@ -992,7 +992,7 @@ Partial Class Form1
         CType(Me.p10, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.p12, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.p11, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Pp9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.p9, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.p8, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.p3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.p2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1011,7 +1011,7 @@ Partial Class Form1
     Friend WithEvents p10 As System.Windows.Forms.PictureBox
     Friend WithEvents p12 As System.Windows.Forms.PictureBox
     Friend WithEvents p11 As System.Windows.Forms.PictureBox
-    Friend WithEvents Pp9 As System.Windows.Forms.PictureBox
+    Friend WithEvents p9 As System.Windows.Forms.PictureBox
     Friend WithEvents p8 As System.Windows.Forms.PictureBox
     Friend WithEvents p3 As System.Windows.Forms.PictureBox
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
